@@ -67,7 +67,7 @@ Public Class form
     End Sub
 
     Private Sub 保存ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 保存ToolStripMenuItem.Click
-        Dim 保存データ As String = "保存する内容"
+        Dim 保存データ As String = TextBox1.Text
         ' False overwrites the file. The relative path resolves against the current directory.
         Dim 出力 As New System.IO.StreamWriter("ファイル名", False)
         出力.Write(保存データ)
