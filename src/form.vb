@@ -36,8 +36,9 @@ Public Class form
     End Sub
 
     Private Sub TextBox1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox1.MouseDoubleClick
-        ColorDialog1.ShowDialog()
-        TextBox1.BackColor = ColorDialog1.Color
+        If ColorDialog1.ShowDialog() = DialogResult.OK Then
+            TextBox1.BackColor = ColorDialog1.Color
+        End If
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged

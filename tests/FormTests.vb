@@ -49,7 +49,7 @@ Public Class FormTests
         Dim 閉じる As New Timer With {.Interval = 300}
         AddHandler 閉じる.Tick, Sub()
                                    閉じる.Stop()
-                                   Application.OpenForms(Application.OpenForms.Count - 1).Close()
+                                   Application.OpenForms(Application.OpenForms.Count - 1).DialogResult = DialogResult.OK
                                End Sub
         閉じる.Start()
         Raise("OnMouseDoubleClick", Mouse(MouseButtons.Left, 10, 10))
