@@ -24,7 +24,7 @@ Partial Class form
         Me.TextBox1 = New System.Windows.Forms.TextBox
         Me.ColorDialog1 = New System.Windows.Forms.ColorDialog
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
-        Me.あToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.WindowsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.休止状態ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.シャットダウンToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
@@ -59,20 +59,20 @@ Partial Class form
         'MenuStrip1
         '
         Me.MenuStrip1.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.あToolStripMenuItem, Me.お手軽メモ帳ToolStripMenuItem, Me.新規作成ToolStripMenuItem, Me.ヘルプToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.WindowsToolStripMenuItem, Me.お手軽メモ帳ToolStripMenuItem, Me.新規作成ToolStripMenuItem, Me.ヘルプToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 218)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(365, 24)
         Me.MenuStrip1.TabIndex = 1
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'あToolStripMenuItem
+        'WindowsToolStripMenuItem
         '
-        Me.あToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.休止状態ToolStripMenuItem, Me.シャットダウンToolStripMenuItem, Me.ToolStripSeparator2})
-        Me.あToolStripMenuItem.Image = CType(resources.GetObject("あToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.あToolStripMenuItem.Name = "あToolStripMenuItem"
-        Me.あToolStripMenuItem.Size = New System.Drawing.Size(77, 20)
-        Me.あToolStripMenuItem.Text = "Windows"
+        Me.WindowsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.休止状態ToolStripMenuItem, Me.シャットダウンToolStripMenuItem, Me.ToolStripSeparator2})
+        Me.WindowsToolStripMenuItem.Image = CType(resources.GetObject("WindowsToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.WindowsToolStripMenuItem.Name = "WindowsToolStripMenuItem"
+        Me.WindowsToolStripMenuItem.Size = New System.Drawing.Size(77, 20)
+        Me.WindowsToolStripMenuItem.Text = "Windows"
         '
         '休止状態ToolStripMenuItem
         '
@@ -190,7 +190,7 @@ Partial Class form
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents あToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WindowsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents お手軽メモ帳ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents お手軽メモ帳を終了ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
