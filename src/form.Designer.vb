@@ -26,7 +26,7 @@ Partial Class form
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.WindowsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.休止状態ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.シャットダウンToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.スタンバイToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.お手軽メモ帳ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.お手軽メモ帳を終了ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -68,7 +68,7 @@ Partial Class form
         '
         'WindowsToolStripMenuItem
         '
-        Me.WindowsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.休止状態ToolStripMenuItem, Me.シャットダウンToolStripMenuItem, Me.ToolStripSeparator2})
+        Me.WindowsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.休止状態ToolStripMenuItem, Me.スタンバイToolStripMenuItem, Me.ToolStripSeparator2})
         Me.WindowsToolStripMenuItem.Image = CType(resources.GetObject("WindowsToolStripMenuItem.Image"), System.Drawing.Image)
         Me.WindowsToolStripMenuItem.Name = "WindowsToolStripMenuItem"
         Me.WindowsToolStripMenuItem.Size = New System.Drawing.Size(77, 20)
@@ -80,11 +80,11 @@ Partial Class form
         Me.休止状態ToolStripMenuItem.Size = New System.Drawing.Size(118, 22)
         Me.休止状態ToolStripMenuItem.Text = "休止状態"
         '
-        'シャットダウンToolStripMenuItem
+        'スタンバイToolStripMenuItem
         '
-        Me.シャットダウンToolStripMenuItem.Name = "シャットダウンToolStripMenuItem"
-        Me.シャットダウンToolStripMenuItem.Size = New System.Drawing.Size(118, 22)
-        Me.シャットダウンToolStripMenuItem.Text = "スタンバイ"
+        Me.スタンバイToolStripMenuItem.Name = "スタンバイToolStripMenuItem"
+        Me.スタンバイToolStripMenuItem.Size = New System.Drawing.Size(118, 22)
+        Me.スタンバイToolStripMenuItem.Text = "スタンバイ"
         '
         'ToolStripSeparator2
         '
@@ -195,7 +195,7 @@ Partial Class form
     Friend WithEvents お手軽メモ帳を終了ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents このソフトについてToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents シャットダウンToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents スタンバイToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 休止状態ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents 新規作成ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

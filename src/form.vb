@@ -53,7 +53,7 @@ Public Class form
         このソフトについて.Show()
     End Sub
 
-    Private Sub シャットダウンToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles シャットダウンToolStripMenuItem.Click
+    Private Sub スタンバイToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles スタンバイToolStripMenuItem.Click
         ' Requests standby. The False arguments ask other applications rather than forcing them,
         ' and leave wake events enabled.
         Application.SetSuspendState(PowerState.Suspend, False, False)
