@@ -35,8 +35,8 @@ Partial Class form
         Me.新規作成ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
         Me.新規作成小さいToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.新規作成longToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.新規作成ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.新規作成大きいToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.新規作成普通ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator
         Me.保存ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ヘルプToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -117,7 +117,7 @@ Partial Class form
         '
         '新規作成ToolStripMenuItem
         '
-        Me.新規作成ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSeparator3, Me.新規作成小さいToolStripMenuItem, Me.新規作成longToolStripMenuItem, Me.新規作成ToolStripMenuItem1, Me.ToolStripSeparator4, Me.保存ToolStripMenuItem})
+        Me.新規作成ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSeparator3, Me.新規作成小さいToolStripMenuItem, Me.新規作成大きいToolStripMenuItem, Me.新規作成普通ToolStripMenuItem, Me.ToolStripSeparator4, Me.保存ToolStripMenuItem})
         Me.新規作成ToolStripMenuItem.Name = "新規作成ToolStripMenuItem"
         Me.新規作成ToolStripMenuItem.Size = New System.Drawing.Size(65, 20)
         Me.新規作成ToolStripMenuItem.Text = "新規作成"
@@ -133,17 +133,17 @@ Partial Class form
         Me.新規作成小さいToolStripMenuItem.Size = New System.Drawing.Size(158, 22)
         Me.新規作成小さいToolStripMenuItem.Text = "新規作成(小さい）"
         '
-        '新規作成longToolStripMenuItem
+        '新規作成大きいToolStripMenuItem
         '
-        Me.新規作成longToolStripMenuItem.Name = "新規作成longToolStripMenuItem"
-        Me.新規作成longToolStripMenuItem.Size = New System.Drawing.Size(158, 22)
-        Me.新規作成longToolStripMenuItem.Text = "新規作成(大きい)"
+        Me.新規作成大きいToolStripMenuItem.Name = "新規作成大きいToolStripMenuItem"
+        Me.新規作成大きいToolStripMenuItem.Size = New System.Drawing.Size(158, 22)
+        Me.新規作成大きいToolStripMenuItem.Text = "新規作成(大きい)"
         '
-        '新規作成ToolStripMenuItem1
+        '新規作成普通ToolStripMenuItem
         '
-        Me.新規作成ToolStripMenuItem1.Name = "新規作成ToolStripMenuItem1"
-        Me.新規作成ToolStripMenuItem1.Size = New System.Drawing.Size(158, 22)
-        Me.新規作成ToolStripMenuItem1.Text = "新規作成(普通)"
+        Me.新規作成普通ToolStripMenuItem.Name = "新規作成普通ToolStripMenuItem"
+        Me.新規作成普通ToolStripMenuItem.Size = New System.Drawing.Size(158, 22)
+        Me.新規作成普通ToolStripMenuItem.Text = "新規作成(普通)"
         '
         'ToolStripSeparator4
         '
@@ -201,8 +201,8 @@ Partial Class form
     Friend WithEvents 新規作成ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents 新規作成小さいToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 新規作成ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 新規作成longToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 新規作成普通ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 新規作成大きいToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ヘルプToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 簡易ヘルプToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Timer1 As System.Windows.Forms.Timer

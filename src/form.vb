@@ -63,7 +63,7 @@ Public Class form
         Application.SetSuspendState(PowerState.Hibernate, False, False)
     End Sub
 
-    Private Sub 新規作成longToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新規作成longToolStripMenuItem.Click
+    Private Sub 新規作成大きいToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新規作成大きいToolStripMenuItem.Click
         新規メモ帳大きい1.Show()
     End Sub
 

@@ -71,7 +71,7 @@ Public Class FormTests
 
     <Fact>
     Public Sub NewLargeMemoPadIsLarger()
-        メモ.新規作成longToolStripMenuItem.PerformClick()
+        メモ.新規作成大きいToolStripMenuItem.PerformClick()
         Dim 大きい = Application.OpenForms.OfType(Of お手軽メモ帳.新規メモ帳大きい1)().Single()
         Assert.True(大きい.Width > メモ.Width AndAlso 大きい.Height > メモ.Height)
         Assert.True(大きい.TextBox1.Multiline AndAlso 大きい.TextBox1.Dock = DockStyle.Fill)
