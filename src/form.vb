@@ -45,7 +45,7 @@ Public Class form
 
     End Sub
 
-    Private Sub お手軽メモ帳を終了ToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles お手軽メモ帳を終了ToolStripMenuItem.Click
+    Private Sub お手軽メモ帳を終了ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles お手軽メモ帳を終了ToolStripMenuItem.Click
         Me.Close()
     End Sub
 
