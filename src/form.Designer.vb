@@ -180,7 +180,7 @@ Partial Class form
         Me.Opacity = 0.7
         Me.Text = "お手軽メモ帳"
         Me.TopMost = True
-        Me.TransparencyKey = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.TransparencyKey = System.Drawing.Color.FromArgb(255, 128, 0)
         Me.MenuStrip1.ResumeLayout(False)
         Me.MenuStrip1.PerformLayout()
         Me.ResumeLayout(False)
